@@ -1,0 +1,3 @@
+Public Class About_us
+
+End Class
