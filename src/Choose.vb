@@ -246,7 +246,7 @@ Public Class Choose
         Me.Height = 100
         Me.Width = 100
         Me.Left = My.Computer.Screen.Bounds.Width \ 2 - Me.Width \ 2
-        Me.Top = My.Computer.Screen.Bounds.Width + 150
+        Me.Top = My.Computer.Screen.Bounds.Height + 150
         loc4 = 0
         Timer9.Interval = 10
         Timer9.Start()

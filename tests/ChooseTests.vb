@@ -21,6 +21,8 @@ Public Class ChooseTests
                        f.Show()
                        PumpUntil(Function() Not timers.Any(Function(t) t.Enabled))
                        f.GetType().GetMethod(entrance, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+                       ' It starts no further than 150 px past the screen's top or bottom edge.
+                       Assert.InRange(f.Top, -f.Height - 150, My.Computer.Screen.Bounds.Height + 150)
                        PumpUntil(Function() Not timers.Any(Function(t) t.Enabled))
 
                        Dim screen = My.Computer.Screen.Bounds
