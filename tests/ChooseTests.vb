@@ -1,7 +1,7 @@
 Public Class ChooseTests
 
     ''' <summary>
-    ''' Job 1: Choose_Load starts one of the nine entrances at random; each is then run on its own.
+    ''' Choose_Load starts one of the nine entrances at random; each is then run on its own.
     ''' </summary>
     <Theory>
     <InlineData("zaher")>
@@ -34,7 +34,7 @@ Public Class ChooseTests
     End Sub
 
     ''' <summary>
-    ''' Jobs 2 and 3: "ورود" opens the chosen game and closes Choose, and the program runs on until
+    ''' "ورود" opens the chosen game and closes Choose, and the program runs on until
     ''' that game's window is closed.
     ''' </summary>
     <Theory>

@@ -1,7 +1,7 @@
 Public Class Form1Tests
 
     ''' <summary>
-    ''' Job 11: X and O take turns; a line shows the winner's message and locks the board.
+    ''' X and O take turns; a line shows the winner's message and locks the board.
     ''' </summary>
     <Theory>
     <InlineData(New Integer() {1, 4, 2, 5, 3}, "xxxoo----", "X برنده شد!")>
@@ -21,7 +21,7 @@ Public Class Form1Tests
     End Sub
 
     ''' <summary>
-    ''' Job 11: a full board without a line is a draw; "از نو" clears the board for X.
+    ''' A full board without a line is a draw; "از نو" clears the board for X.
     ''' </summary>
     <Fact>
     Public Sub AFullBoardIsADrawAndRestartClearsIt()

@@ -1,7 +1,7 @@
 Public Class Form2Tests
 
     ''' <summary>
-    ''' Job 5: with no line to complete or block, X's square locks and O goes on one free square;
+    ''' With no line to complete or block, X's square locks and O goes on one free square;
     ''' where X has two in a line, O blocks it.
     ''' </summary>
     <Fact>
@@ -24,7 +24,7 @@ Public Class Form2Tests
     End Sub
 
     ''' <summary>
-    ''' Job 6: X's win ends the game before the computer moves; O completes its own line rather
+    ''' X's win ends the game before the computer moves; O completes its own line rather
     ''' than block X's. Each win shows its message, locks the board and counts once.
     ''' </summary>
     <Theory>
@@ -44,7 +44,7 @@ Public Class Form2Tests
     End Sub
 
     ''' <summary>
-    ''' Job 7: X's last mark fills the board with no line: the computer has no square left.
+    ''' X's last mark fills the board with no line: the computer has no square left.
     ''' </summary>
     <Fact>
     Public Sub AFullBoardWithoutALineIsADraw()
@@ -59,9 +59,6 @@ Public Class Form2Tests
                    End Sub)
     End Sub
 
-    ''' <summary>
-    ''' Job 8.
-    ''' </summary>
     <Fact>
     Public Sub RestartClearsAndUnlocksTheBoardAndKeepsTheTallies()
         OnUiThread(Sub()
@@ -78,7 +75,7 @@ Public Class Form2Tests
     End Sub
 
     ''' <summary>
-    ''' Job 9, the No path: "خروج" and a close of the window both ask, and No keeps the game.
+    ''' The No path: "خروج" and a close of the window both ask, and No keeps the game.
     ''' </summary>
     <Fact>
     Public Sub NoAtTheExitQuestionKeepsTheGame()
@@ -92,9 +89,6 @@ Public Class Form2Tests
                    End Sub)
     End Sub
 
-    ''' <summary>
-    ''' Job 10.
-    ''' </summary>
     <Fact>
     Public Sub AboutFadesInUntilOpaque()
         OnUiThread(Sub()
