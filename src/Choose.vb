@@ -53,7 +53,7 @@ Public Class Choose
     Private Sub zaher()
         ' The form starts fully transparent. At 0.035 every 25 ms it takes about 29 ticks, roughly
         ' 0.7 s, to reach full opacity.
-        Me.Opacity = (100 - 100)
+        Me.Opacity = 0
         Timer1.Interval = 25
         Timer1.Start()
     End Sub
