@@ -19,8 +19,8 @@ Public Class Choose
         Randomize()
         ' Rnd() returns a value in [0, 1), so this always yields 1 to 9, one for each entrance
         ' animation below. Randomize seeds it so each launch can pick a different one.
-        Dim TAKADO As Object = Int(Rnd() * 9) + 1
-        Select Case TAKADO
+        Dim entrance As Object = Int(Rnd() * 9) + 1
+        Select Case entrance
             Case 1
                 zaher()
             Case 2
