@@ -1,12 +1,12 @@
 Public Class Choose
     ''' <summary>
-    ''' loc, loc1, loc3 and loc4 are phase flags for Timer4, Timer5, Timer8 and Timer9. 0 means the
-    ''' form is still sliding and 1 means it is growing.
+    ''' The phase flags of Timer4, Timer5, Timer8 and Timer9. 0 means the form is still sliding and
+    ''' 1 means it is growing.
     ''' </summary>
-    Dim loc As Integer
-    Dim loc1 As Integer
-    Dim loc3 As Integer
-    Dim loc4 As Integer
+    Dim timer4Phase As Integer
+    Dim timer5Phase As Integer
+    Dim timer8Phase As Integer
+    Dim timer9Phase As Integer
 
     ''' <summary>
     ''' End stops the whole program at once, not just this form.
@@ -105,18 +105,18 @@ Public Class Choose
         Me.Width = 100
         Me.Left = My.Computer.Screen.Bounds.Width + 20
         Me.Top = My.Computer.Screen.Bounds.Height \ 2 - Me.Height \ 2
-        loc = 0
+        timer4Phase = 0
         Timer4.Interval = 15
         Timer4.Start()
     End Sub
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         ' Phase 0 slides the form to the centre. Phase 1 grows it.
-        If loc = 0 Then
+        If timer4Phase = 0 Then
             If Me.Left > My.Computer.Screen.Bounds.Width \ 2 - Me.Width \ 2 Then
                 Me.Left = Me.Left - 10
 
             Else
-                loc = 1
+                timer4Phase = 1
             End If
         Else
             ' Each step moves Left by 5 and adds 10 to Width, so the form stays centred. Because
@@ -144,16 +144,16 @@ Public Class Choose
         Me.Width = 100
         Me.Left = -Me.Width - 150
         Me.Top = My.Computer.Screen.Bounds.Height \ 2 - Me.Height \ 2
-        loc1 = 0
+        timer5Phase = 0
         Timer5.Interval = 15
         Timer5.Start()
     End Sub
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
-        If loc1 = 0 Then
+        If timer5Phase = 0 Then
             If Me.Left < My.Computer.Screen.Bounds.Width \ 2 - Me.Width \ 2 Then
                 Me.Left = Me.Left + 10
             Else
-                loc1 = 1
+                timer5Phase = 1
             End If
         Else
             If Me.Width < 433 Then
@@ -210,17 +210,17 @@ Public Class Choose
         Me.Width = 100
         Me.Left = My.Computer.Screen.Bounds.Width \ 2 - Me.Width \ 2
         Me.Top = -Me.Height - 150
-        loc3 = 0
+        timer8Phase = 0
         Timer8.Interval = 10
         Timer8.Start()
     End Sub
     Private Sub Timer8_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer8.Tick
-        If loc3 = 0 Then
+        If timer8Phase = 0 Then
             ' Stopping at half the screen height minus 50 centres the 100 px tall box vertically.
             If Me.Top < My.Computer.Screen.Bounds.Height \ 2 - 50 Then
                 Me.Top = Me.Top + 10
             Else
-                loc3 = 1
+                timer8Phase = 1
             End If
         Else
             ' This animation grows the height first and then the width, the reverse of Timer4 and
@@ -247,16 +247,16 @@ Public Class Choose
         Me.Width = 100
         Me.Left = My.Computer.Screen.Bounds.Width \ 2 - Me.Width \ 2
         Me.Top = My.Computer.Screen.Bounds.Height + 150
-        loc4 = 0
+        timer9Phase = 0
         Timer9.Interval = 10
         Timer9.Start()
     End Sub
     Private Sub Timer9_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer9.Tick
-        If loc4 = 0 Then
+        If timer9Phase = 0 Then
             If Me.Top > My.Computer.Screen.Bounds.Height \ 2 - 50 Then
                 Me.Top = Me.Top - 10
             Else
-                loc4 = 1
+                timer9Phase = 1
             End If
         Else
             If Me.Height < 198 Then
